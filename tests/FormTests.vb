@@ -29,6 +29,9 @@ Public Class FormTests
         System.IO.File.Delete(LogPath)
         MyProject.Forms.Form1.Button2.PerformClick()
         Assert.Equal("no log to read", MyProject.Forms.Form6.RichTextBox1.Text)
+        MyProject.Forms.Form6.Button2.PerformClick()
+        MyProject.Forms.Form6.Button1.PerformClick()
+        Assert.Equal("no log to read", MyProject.Forms.Form6.RichTextBox1.Text)
         MyProject.Forms.Form6.Close()
 
         System.IO.File.WriteAllText(LogPath, "Installed Adder")
